@@ -21,8 +21,8 @@ Public NotInheritable Class SplashScreen1
 
             ' Stopping first keeps later ticks from reopening Form1.
             Timer1.Stop()
-            Hide()
             Form1.Show()
+            Close()
 
         End If
     End Sub
