@@ -1,5 +1,5 @@
 Public Class Form1
-    Private Sub DetectScreenResolutionToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub DetectScreenResolutionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
         Form3.Show()
     End Sub
 
