@@ -86,6 +86,9 @@ Public Class Form1
                 ' it is the way back.
                 Me.Visible = False
                 NotifyIcon1.Visible = True
+            ElseIf NotifyIcon1.Visible And Not Me.Visible Then
+                ' Restored from the tray while still hidden (Mono maps it without showing it).
+                Me.Visible = True
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -102,11 +105,11 @@ Public Class Form1
             Me.Visible = True
             WindowState = FormWindowState.Minimized
 
-            startTime.AddSeconds(5)
+            startTime = Now.AddSeconds(5)
 
             Do
                 System.Windows.Forms.Application.DoEvents()
-            Loop While Date.Compare(Date.Now, Now) <> 0
+            Loop While Date.Compare(Date.Now, startTime) < 0
 
             ' Only the primary screen is copied. The bitmap matches its bounds, so 1920x1080 at 32
             ' bits per pixel is about 8.3 MB.
