@@ -1,6 +1,9 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs test code on a thread of its own, as the program's UI thread (the forms' default instances
-''' belong to it), and answers the dialogs that the code opens there.
+''' belong to it), then closes the forms it left open, and answers the dialogs that the code opens
+''' there.
 ''' </summary>
 Friend Module UI
 
@@ -11,9 +14,23 @@ Friend Module UI
                                                    body()
                                                Catch ex As Exception
                                                    failure = ex
+                                               Finally
+                                                   ' Closing a form may open another (Form1 again) or ask first (Confirm close?).
+                                                   ' Mono leaves a tray icon out of its form's components, so it is disposed
+                                                   ' here, on its own thread, before a finalizer would hang on it.
+                                                   For round = 1 To 3
+                                                       For Each form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                           For Each field In form.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                                                               If field.FieldType Is GetType(NotifyIcon) Then CType(field.GetValue(form), NotifyIcon).Dispose()
+                                                           Next
+                                                           Answer("OK")
+                                                           form.Close()
+                                                       Next
+                                                   Next
                                                End Try
                                            End Sub)
         thread.SetApartmentState(Threading.ApartmentState.STA)
+        thread.IsBackground = True
         thread.Start()
         Assert.True(thread.Join(60000), "the UI thread did not finish")
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()

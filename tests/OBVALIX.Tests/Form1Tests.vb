@@ -1,0 +1,158 @@
+''' <summary>The main window's jobs, through its own menu items, buttons and handlers.</summary>
+Public Class Form1Tests
+
+    Private Shared ReadOnly Property Main As OBVALIX.Form1
+        Get
+            Return OBVALIX.My.Forms.Form1
+        End Get
+    End Property
+
+    Private Shared Function TrayIcon() As NotifyIcon
+        Return CType(GetType(OBVALIX.Form1).GetProperty("NotifyIcon1", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Main), NotifyIcon)
+    End Function
+
+    Private Shared Sub DoubleClickTrayIcon()
+        GetType(OBVALIX.Form1).GetMethod("NotifyIcon1_MouseDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) _
+            .Invoke(Main, {TrayIcon(), New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)})
+    End Sub
+
+    ''' <summary>Captures the region under the frame, as choosing the menu item twice does.</summary>
+    Private Shared Sub CaptureRegion()
+        Main.Show()
+        Main.CaptureSelectedRegionToolStripMenuItem.PerformClick()
+        Main.CaptureSelectedRegionToolStripMenuItem.PerformClick()
+    End Sub
+
+    ''' <summary>Answers the save dialog with this file name.</summary>
+    Private Shared Sub SaveAs(ByVal path As String)
+        UI.Answer("Save", Sub(dialog) UI.Controls(dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path)
+    End Sub
+
+    <Fact>
+    Sub Hide_HidesTheWindowAndShowsTheTrayIcon()
+        UI.Run(Sub()
+                   Main.Show()
+                   Main.BtnHide.PerformClick()
+                   Assert.True(UI.WaitFor(Function() Not Main.Visible))
+                   Assert.True(TrayIcon().Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub DoubleClickOnTheTrayIcon_CapturesTheScreenIntoBothPictures_AndBringsTheWindowBack()
+        UI.Run(Sub()
+                   Main.Show()
+                   Main.HideToolStripMenuItem.PerformClick()
+                   Assert.True(UI.WaitFor(Function() Not Main.Visible))
+
+                   DoubleClickTrayIcon()
+
+                   Assert.True(UI.WaitFor(Function() Main.Visible AndAlso Main.WindowState = FormWindowState.Normal))
+                   Assert.Equal(Screen.PrimaryScreen.Bounds.Size, Main.PictureBox1.Image.Size)
+                   Assert.Same(Main.PictureBox1.Image, OBVALIX.My.Forms.Form6.Picture.Image)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub CaptureSelectedRegion_ShowsTheFrame_ThenCapturesItsArea()
+        UI.Run(Sub()
+                   Main.Show()
+                   Main.CaptureSelectedRegionToolStripMenuItem.PerformClick()
+                   Dim frame = OBVALIX.My.Forms.Form7
+                   Assert.True(frame.Visible)
+                   Assert.Null(Main.PictureBox1.Image)
+
+                   Main.CaptureSelectedRegionToolStripMenuItem.PerformClick()
+
+                   Dim expected = New Size(frame.ClientSize.Width + 15, frame.ClientSize.Height + 25)
+                   Assert.Equal(expected, Main.PictureBox1.Image.Size)
+                   Assert.Equal(expected, OBVALIX.My.Forms.Form6.Picture.Image.Size)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub SaveItems_WriteTheirFormat_AndSaveImageWritesBmp()
+        UI.Run(Sub()
+                   CaptureRegion()
+                   Dim saves = {(Main.SaveFileAsJPEGToolStripMenuItem, New Byte() {&HFF, &HD8}),
+                                (Main.SaveFileToolStripMenuItem, New Byte() {AscW("B"c), AscW("M"c)}),
+                                (Main.SaveFileAsPNGToolStripMenuItem, New Byte() {&H89, AscW("P"c), AscW("N"c), AscW("G"c)}),
+                                (Main.SaveFileAsTIFFToolStripMenuItem, New Byte() {AscW("G"c), AscW("I"c), AscW("F"c)})}
+                   For Each save In saves
+                       Dim path = IO.Path.GetTempFileName()
+                       File.Delete(path)
+                       SaveAs(path)
+                       save.Item1.PerformClick()
+                       Assert.Equal(save.Item2, File.ReadAllBytes(path).Take(save.Item2.Length))
+                   Next
+
+                   Dim named = IO.Path.GetTempFileName() & ".png"
+                   SaveAs(named)
+                   Main.QButton1.PerformClick()
+                   Assert.Equal(New Byte() {AscW("B"c), AscW("M"c)}, File.ReadAllBytes(named).Take(2))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub CloseImage_EmptiesThePicture_AndSaveThenWritesNothing()
+        UI.Run(Sub()
+                   CaptureRegion()
+                   Main.CloseImageToolStripMenuItem.PerformClick()
+                   Assert.Null(Main.PictureBox1.Image)
+
+                   Dim path = IO.Path.GetTempFileName()
+                   File.Delete(path)
+                   SaveAs(path)
+                   Main.SaveFileAsPNGToolStripMenuItem.PerformClick()
+                   Assert.False(File.Exists(path))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub CopyImageToClipboard_FromMenuAndPicture_CopiesAndSaysSo_AndWithoutPictureDoesNothing()
+        UI.Run(Sub()
+                   CaptureRegion()
+                   For Each item In {Main.CopyImageToClipboardToolStripMenuItem, Main.ToolStripMenuItem3}
+                       Clipboard.Clear()
+                       Dim shown = UI.Answer("OK")
+                       item.PerformClick()
+                       Assert.Contains("Your screenshot has been added to the clipboard", shown)
+                       ' Mono's clipboard gives no image back to its own process, so only its presence is seen.
+                       Assert.True(Clipboard.ContainsImage())
+                   Next
+
+                   Main.CloseImageToolStripMenuItem.PerformClick()
+                   Clipboard.Clear()
+                   Main.CopyImageToClipboardToolStripMenuItem.PerformClick()
+                   Main.ToolStripMenuItem3.PerformClick()
+                   Assert.False(Clipboard.ContainsImage())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub ViewImage_ShowsTheCaptureInForm6()
+        UI.Run(Sub()
+                   CaptureRegion()
+                   Main.ViewToolStripMenuItem.PerformClick()
+                   Assert.True(OBVALIX.My.Forms.Form6.Visible)
+                   Assert.Equal(Main.PictureBox1.Image.Size, OBVALIX.My.Forms.Form6.Picture.Image.Size)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub Exit_AsksFirst_CancelKeepsTheWindow_OkClosesIt()
+        UI.Run(Sub()
+                   Dim form = Main
+                   form.Show()
+                   Dim shown = UI.Answer("Cancel")
+                   form.ExitToolStripMenuItem1.PerformClick()
+                   Assert.Contains("Confirm close?", shown)
+                   Assert.False(form.IsDisposed)
+
+                   UI.Answer("OK")
+                   form.ExitToolStripMenuItem.PerformClick()
+                   Assert.True(UI.WaitFor(Function() form.IsDisposed))
+               End Sub)
+    End Sub
+
+End Class
