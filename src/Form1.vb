@@ -171,7 +171,7 @@ Public Class Form1
         Dim result As DialogResult = MessageBox.Show("Made by GALVAREN Apps, Would you like to visit our website?", "Message", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
 
         If result = Windows.Forms.DialogResult.Yes Then
-            Process.Start("http://www.evorapps.example")
+            Process.Start("xdg-open", "http://www.evorapps.example")
         Else
 
 

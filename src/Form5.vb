@@ -30,7 +30,7 @@ Public Class Form5
         ' Only Yes opens the browser; No leaves the window unchanged.
         If result = System.Windows.Forms.DialogResult.Yes Then
             'go to the youtube channel
-            Process.Start("https://www.youtube.com/user/sampleapps?feature=mhee")
+            Process.Start("xdg-open", "https://www.youtube.com/user/sampleapps?feature=mhee")
         Else
         End If
     End Sub
