@@ -140,6 +140,19 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Sub AboutUs_YesHandsTheSiteToTheOpener_NoDoesNothing()
+        UI.Run(Sub()
+                   Dim opened = UI.FakeOpener()
+                   UI.Answer("No")
+                   Main.AboutUsToolStripMenuItem.PerformClick()
+                   UI.Answer("Yes")
+                   Main.AboutUsToolStripMenuItem.PerformClick()
+                   Assert.True(UI.WaitFor(Function() File.Exists(opened)))
+                   Assert.Equal({"http://www.evorapps.example"}, File.ReadAllLines(opened))
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub Exit_AsksFirst_CancelKeepsTheWindow_OkClosesIt()
         UI.Run(Sub()
                    Dim form = Main

@@ -58,6 +58,20 @@ Friend Module UI
         Return shown
     End Function
 
+    ''' <summary>
+    ''' Puts a desktop opener first on PATH that only writes down the address it is handed, and
+    ''' returns the file it writes to.
+    ''' </summary>
+    Function FakeOpener() As String
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(folder)
+        Dim opener = IO.Path.Combine(folder, "xdg-open")
+        IO.File.WriteAllText(opener, "#!/bin/sh" & vbLf & "echo ""$@"" >> " & folder & "/opened" & vbLf)
+        Process.Start("chmod", "+x " & opener).WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", folder & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Return IO.Path.Combine(folder, "opened")
+    End Function
+
     ''' <summary>The control and all those inside it.</summary>
     Function Controls(ByVal parent As Control) As IEnumerable(Of Control)
         Return {parent}.Concat(parent.Controls.Cast(Of Control)().SelectMany(AddressOf Controls))
