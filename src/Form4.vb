@@ -19,11 +19,11 @@ Public Class Form4
 
     ' declare your API's
     Private Declare Function FindWindow Lib "user32.dll" Alias "FindWindowA" _
-      (ByVal lpClassName As String, ByVal lpWindowName As String) As Integer
+      (<MarshalAs(UnmanagedType.LPStr)> ByVal lpClassName As String, <MarshalAs(UnmanagedType.LPStr)> ByVal lpWindowName As String) As Integer
     ' declare your API's
     Private Declare Function FindWindowEx Lib "user32.dll" Alias "FindWindowExA" _
-        (ByVal hWnd1 As Integer, ByVal hWnd2 As Integer, ByVal lpsz1 As String, _
-        ByVal lpsz2 As String) As Integer
+        (ByVal hWnd1 As Integer, ByVal hWnd2 As Integer, <MarshalAs(UnmanagedType.LPStr)> ByVal lpsz1 As String, _
+        <MarshalAs(UnmanagedType.LPStr)> ByVal lpsz2 As String) As Integer
     Private Declare Function ShowWindow Lib "user32.dll" (ByVal hwnd As Integer, ByVal nCmdShow As Integer) As Integer
     Private Declare Function PostMessage Lib "user32.dll" Alias "PostMessageA" (ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
     Private Declare Function EnableWindow Lib "user32.dll" (ByVal hwnd As Integer, ByVal fEnable As Integer) As Integer

@@ -35,7 +35,7 @@ Public Class clsDWRes
     End Structure
 
     Private Declare Function EnumDisplaySettings Lib "user32" Alias "EnumDisplaySettingsA" _
-      (ByVal lpszDeviceName As String, ByVal iModeNum As Integer, ByRef lpDevMode As DEVMODE) As Integer
+      (<Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpszDeviceName As String, ByVal iModeNum As Integer, ByRef lpDevMode As DEVMODE) As Integer
     Private Declare Function ChangeDisplaySettings Lib "user32" Alias "ChangeDisplaySettingsA" _
       (ByRef lpDevMode As DEVMODE, ByVal dwFlags As Integer) As Integer
 

@@ -1,6 +1,6 @@
 /* Stand-in for the Windows shell and display (user32, shell32), which Linux does not have.
- * Built twice, as libuser32.so and libshell32.so, and laid beside OBVALIX.exe, where Mono finds
- * them for "user32" and "shell32". It holds the shell windows that the program looks up, whether
+ * Built as libwinshell.so and laid beside OBVALIX.exe; the dllmap in App.config sends "user32" and
+ * "shell32" to it. It holds the shell windows that the program looks up, whether
  * each is shown, the app bar state and the display mode, changes them as the calls say, and prints
  * one line per call to stderr. Only the calls that the program makes are here. */
 #include <stdio.h>
