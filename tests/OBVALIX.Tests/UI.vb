@@ -15,17 +15,16 @@ Friend Module UI
                                                Catch ex As Exception
                                                    failure = ex
                                                Finally
-                                                   ' Closing a form may open another (Form1 again) or ask first (Confirm close?).
-                                                   ' Mono leaves a tray icon out of its form's components, so it is disposed
-                                                   ' here, on its own thread, before a finalizer would hang on it.
-                                                   For round = 1 To 3
-                                                       For Each form In Application.OpenForms.Cast(Of Form)().ToList()
-                                                           For Each field In form.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-                                                               If field.FieldType Is GetType(NotifyIcon) Then CType(field.GetValue(form), NotifyIcon).Dispose()
-                                                           Next
-                                                           Answer("OK")
-                                                           form.Close()
-                                                       Next
+                                                   ' The forms are hidden; Form1 is closed too (its question answered), as Mono would
+                                                   ' close it at exit, and its tray icon disposed here, on its own thread, as Mono
+                                                   ' leaves that out of the form's components and its finalizer would hang.
+                                                   For Each form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                       form.Hide()
+                                                       Dim main = TryCast(form, OBVALIX.Form1)
+                                                       If main Is Nothing Then Continue For
+                                                       main.GetType().GetProperty("NotifyIcon1", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(main).Dispose()
+                                                       Answer("OK")
+                                                       main.Close()
                                                    Next
                                                End Try
                                            End Sub)
@@ -78,8 +77,8 @@ Friend Module UI
     End Function
 
     ''' <summary>Lets the message loop run until the condition holds, for five seconds at most.</summary>
-    Function WaitFor(ByVal condition As Func(Of Boolean)) As Boolean
-        Dim until = Date.Now.AddSeconds(5)
+    Function WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Double = 5) As Boolean
+        Dim until = Date.Now.AddSeconds(seconds)
         Do Until condition()
             If Date.Now > until Then Return False
             Application.DoEvents()
