@@ -180,7 +180,7 @@ Partial Class Form4
         Me.ControlBox = False
         Me.Controls.Add(Me.QRibbonCaption1)
         Me.Controls.Add(Me.TabControl1)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximumSize = New System.Drawing.Size(187, 311)
         Me.MinimumSize = New System.Drawing.Size(187, 311)

@@ -151,7 +151,7 @@ Partial Class Form6
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.AutoScroll = True
+        Me.AutoScroll = False
         Me.ClientSize = New System.Drawing.Size(813, 546)
         Me.ControlBox = False
         Me.Controls.Add(Me.PictureBox2)
