@@ -7,13 +7,9 @@ Public Class Form1Tests
         End Get
     End Property
 
-    Private Shared Function TrayIcon() As NotifyIcon
-        Return CType(GetType(OBVALIX.Form1).GetProperty("NotifyIcon1", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Main), NotifyIcon)
-    End Function
-
     Private Shared Sub DoubleClickTrayIcon()
         GetType(OBVALIX.Form1).GetMethod("NotifyIcon1_MouseDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) _
-            .Invoke(Main, {TrayIcon(), New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)})
+            .Invoke(Main, {UI.TrayIcon(Main), New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)})
     End Sub
 
     ''' <summary>Captures the region under the frame, as choosing the menu item twice does.</summary>
@@ -34,7 +30,7 @@ Public Class Form1Tests
                    Main.Show()
                    Main.BtnHide.PerformClick()
                    Assert.True(UI.WaitFor(Function() Not Main.Visible))
-                   Assert.True(TrayIcon().Visible)
+                   Assert.True(UI.TrayIcon(Main).Visible)
                End Sub)
     End Sub
 

@@ -22,7 +22,7 @@ Friend Module UI
                                                        form.Hide()
                                                        Dim main = TryCast(form, OBVALIX.Form1)
                                                        If main Is Nothing Then Continue For
-                                                       main.GetType().GetProperty("NotifyIcon1", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(main).Dispose()
+                                                       TrayIcon(main).Dispose()
                                                        Answer("OK")
                                                        main.Close()
                                                    Next
@@ -69,6 +69,11 @@ Friend Module UI
         Process.Start("chmod", "+x " & opener).WaitForExit()
         Environment.SetEnvironmentVariable("PATH", folder & ":" & Environment.GetEnvironmentVariable("PATH"))
         Return IO.Path.Combine(folder, "opened")
+    End Function
+
+    ''' <summary>Form1's tray icon (a private field of the form).</summary>
+    Function TrayIcon(ByVal main As OBVALIX.Form1) As NotifyIcon
+        Return CType(GetType(OBVALIX.Form1).GetProperty("NotifyIcon1", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(main), NotifyIcon)
     End Function
 
     ''' <summary>The control and all those inside it.</summary>
