@@ -57,12 +57,27 @@ Public Class Form1Tests
                    Dim frame = OBVALIX.My.Forms.Form7
                    Assert.True(frame.Visible)
                    Assert.Null(Main.PictureBox1.Image)
+                   Dim expected = New Size(frame.Width + 15, frame.Height + 25)
 
                    Main.CaptureSelectedRegionToolStripMenuItem.PerformClick()
 
-                   Dim expected = New Size(frame.ClientSize.Width + 15, frame.ClientSize.Height + 25)
                    Assert.Equal(expected, Main.PictureBox1.Image.Size)
                    Assert.Equal(expected, OBVALIX.My.Forms.Form6.Picture.Image.Size)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub CaptureSelectedRegion_FrameClosedByTheUser_LeavesTheProgramRunning_AndTheItemOpensItAgain()
+        UI.Run(Sub()
+                   Main.Show()
+                   Main.CaptureSelectedRegionToolStripMenuItem.PerformClick()
+                   OBVALIX.My.Forms.Form7.Close()
+                   ' The message loop runs on, as it does after a click on the frame's close box.
+                   UI.WaitFor(Function() False, 1)
+                   Assert.True(Main.Visible)
+
+                   Main.CaptureSelectedRegionToolStripMenuItem.PerformClick()
+                   Assert.True(OBVALIX.My.Forms.Form7.Visible)
                End Sub)
     End Sub
 
