@@ -93,6 +93,12 @@ Namespace Qios.DevSuite.Components.Ribbon
 
         Public Event ItemActivated(ByVal sender As Object, ByVal e As Qios.DevSuite.Components.QCompositeEventArgs)
 
+        ''' <summary>The bar grows to the rows that its buttons need at the window's width.</summary>
+        Public Sub New()
+            AutoSize = True
+            AutoSizeMode = AutoSizeMode.GrowAndShrink
+        End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
