@@ -82,6 +82,11 @@ Public Class Form1
     Private Sub Form1_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
         Try
             If Me.WindowState = FormWindowState.Minimized Then
+                ' Shown again by another window of the program that has the focus as it closes (Form3's
+                ' Exit, say) while in the tray: Mono raises this inside Show, before the window manager
+                ' maps the window, and hiding it here would leave an empty frame on screen. The Resize
+                ' that follows the mapping hides it.
+                If Me.Visible AndAlso Application.OpenForms.Cast(Of Form)().Any(Function(f) f IsNot Me AndAlso f.ContainsFocus) Then Exit Sub
                 ' Minimizing hides the window, so only the tray icon is left, and double-clicking
                 ' it is the way back.
                 Me.Visible = False

@@ -50,6 +50,26 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Sub DetectScreenResolutionFromTheTray_ClosedAgain_OneDoubleClickBringsTheWindowBack()
+        UI.Run(Sub()
+                   Main.Show()
+                   Main.HideToolStripMenuItem.PerformClick()
+                   Assert.True(UI.WaitFor(Function() Not Main.Visible))
+                   Main.ToolStripMenuItem2.PerformClick()
+                   Dim resolution = OBVALIX.My.Forms.Form3
+                   Assert.True(UI.WaitFor(Function() resolution.ContainsFocus))
+                   resolution.QButton1.PerformClick()
+                   ' The message loop runs on while the window manager maps the main window again.
+                   UI.WaitFor(Function() False, 1)
+
+                   DoubleClickTrayIcon()
+
+                   Assert.True(UI.WaitFor(Function() Main.Visible AndAlso Main.WindowState = FormWindowState.Normal))
+                   Assert.Equal(Screen.PrimaryScreen.Bounds.Size, Main.PictureBox1.Image.Size)
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub CaptureSelectedRegion_ShowsTheFrame_ThenCapturesItsArea()
         UI.Run(Sub()
                    Main.Show()
