@@ -68,10 +68,12 @@ Public Class Form6
 
     Private Sub QCompositeButton3_ItemActivated_1(ByVal sender As Object, ByVal e As Qios.DevSuite.Components.QCompositeEventArgs) Handles QCompositeButton3.ItemActivated
         ' ShowDialog blocks until the dialog closes, so the text boxes hold the user's entries;
-        ' their text converts to Integer on assignment.
-        Dialog1.ShowDialog()
-        Me.Height = Dialog1.TextBox2.Text
-        Me.Width = Dialog1.TextBox1.Text
+        ' the window is resized only when OK closes it and both boxes hold whole numbers.
+        Dim newHeight, newWidth As Integer
+        If Dialog1.ShowDialog() = DialogResult.OK AndAlso Integer.TryParse(Dialog1.TextBox2.Text, newHeight) AndAlso Integer.TryParse(Dialog1.TextBox1.Text, newWidth) Then
+            Me.Height = newHeight
+            Me.Width = newWidth
+        End If
     End Sub
 
 

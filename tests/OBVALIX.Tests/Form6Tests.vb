@@ -27,14 +27,21 @@ Public Class Form6Tests
     End Sub
 
     <Fact>
-    Sub SetWindowSize_AsksWidthAndHeight_ResetWindowSizeRestoresIt()
+    Sub SetWindowSize_AsksWidthAndHeight_CancelOrAnEmptyBoxKeepsTheSize_ResetWindowSizeRestoresIt()
         UI.Run(Sub()
-                   UI.Answer("OK", Sub(dialog)
-                                       Dim sizes = CType(dialog, OBVALIX.Dialog1)
+                   Dim sizes = OBVALIX.My.Forms.Dialog1
+                   UI.Answer("OK", Sub()
                                        sizes.TextBox1.Text = "600"
                                        sizes.TextBox2.Text = "400"
                                    End Sub)
                    Dim view = Launch("Set Window Size")
+                   Assert.Equal(New Size(600, 400), view.Size)
+
+                   UI.Answer("Cancel", Sub() sizes.TextBox1.Text = "300")
+                   Launch("Set Window Size")
+                   Assert.Equal(New Size(600, 400), view.Size)
+                   UI.Answer("OK", Sub() sizes.TextBox2.Text = "")
+                   Launch("Set Window Size")
                    Assert.Equal(New Size(600, 400), view.Size)
 
                    Launch("Reset Window Size")
