@@ -5,8 +5,8 @@ Public Class Form1
 
     Private Sub SaveFileToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveFileToolStripMenuItem.Click
         Dim sfd As New SaveFileDialog()
-        ' If nothing has been captured, Image.Save throws and the empty Catch absorbs it, so no
-        ' file is written and no message is shown.
+        ' If nothing has been captured, Image.Save throws and no file is written; the message
+        ' tells the user.
         Try
             sfd.Title = "Save File"
             sfd.FileName = "*.bmp"
@@ -17,6 +17,7 @@ Public Class Form1
                 PictureBox1.Image.Save(sfd.FileName, Imaging.ImageFormat.Bmp)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -30,6 +31,7 @@ Public Class Form1
                 PictureBox1.Image.Save(fm.FileName, Imaging.ImageFormat.Jpeg)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -43,6 +45,7 @@ Public Class Form1
                 PictureBox1.Image.Save(sd.FileName, Imaging.ImageFormat.Png)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -56,6 +59,7 @@ Public Class Form1
                 PictureBox1.Image.Save(sg.FileName, Imaging.ImageFormat.Gif)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -203,9 +207,18 @@ Public Class Form1
             sfd.FileName = "Screenshot Image 1"
             sfd.Filter = "Select A file Type|*.*|Joint Photographic Experts Group [JPEG]|*.jpg|Bitmap [BMP|*.bmp|Tagged Image File Format [TIFF]|*.tiff|Portable Network Graphics [PNG]|*.png"
             If sfd.ShowDialog() = DialogResult.OK Then
-                PictureBox1.Image.Save(sfd.FileName, Imaging.ImageFormat.Bmp)
+                ' The extension of the chosen name decides the encoding; a name without one of
+                ' these is saved as a bitmap.
+                Dim format As Imaging.ImageFormat = Imaging.ImageFormat.Bmp
+                Select Case IO.Path.GetExtension(sfd.FileName).ToLower()
+                    Case ".jpg", ".jpeg" : format = Imaging.ImageFormat.Jpeg
+                    Case ".tiff", ".tif" : format = Imaging.ImageFormat.Tiff
+                    Case ".png" : format = Imaging.ImageFormat.Png
+                End Select
+                PictureBox1.Image.Save(sfd.FileName, format)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 

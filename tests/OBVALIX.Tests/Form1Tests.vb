@@ -102,7 +102,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Sub SaveItems_WriteTheirFormat_AndSaveImageWritesBmp()
+    Sub SaveItems_WriteTheirFormat_AndSaveImageWritesTheFormatOfTheNamesExtension()
         UI.Run(Sub()
                    CaptureRegion()
                    Dim saves = {(Main.SaveFileAsJPEGToolStripMenuItem, New Byte() {&HFF, &HD8}),
@@ -120,12 +120,18 @@ Public Class Form1Tests
                    Dim named = IO.Path.GetTempFileName() & ".png"
                    SaveAs(named)
                    Main.QButton1.PerformClick()
-                   Assert.Equal(New Byte() {AscW("B"c), AscW("M"c)}, File.ReadAllBytes(named).Take(2))
+                   Assert.Equal(New Byte() {&H89, AscW("P"c), AscW("N"c), AscW("G"c)}, File.ReadAllBytes(named).Take(4))
+
+                   Dim plain = IO.Path.GetTempFileName()
+                   File.Delete(plain)
+                   SaveAs(plain)
+                   Main.QButton1.PerformClick()
+                   Assert.Equal(New Byte() {AscW("B"c), AscW("M"c)}, File.ReadAllBytes(plain).Take(2))
                End Sub)
     End Sub
 
     <Fact>
-    Sub CloseImage_EmptiesThePicture_AndSaveThenWritesNothing()
+    Sub CloseImage_EmptiesThePicture_AndSaveThenWritesNothingAndSaysSo()
         UI.Run(Sub()
                    CaptureRegion()
                    Main.CloseImageToolStripMenuItem.PerformClick()
@@ -133,9 +139,14 @@ Public Class Form1Tests
 
                    Dim path = IO.Path.GetTempFileName()
                    File.Delete(path)
-                   SaveAs(path)
+                   Dim shown As List(Of String) = Nothing
+                   UI.Answer("Save", Sub(dialog)
+                                         UI.Controls(dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                                         shown = UI.Answer("OK")
+                                     End Sub)
                    Main.SaveFileAsPNGToolStripMenuItem.PerformClick()
                    Assert.False(File.Exists(path))
+                   Assert.NotEmpty(shown)
                End Sub)
     End Sub
 
