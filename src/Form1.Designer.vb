@@ -189,7 +189,7 @@ Partial Class Form1
         'CopyImageToClipboardToolStripMenuItem
         '
         Me.CopyImageToClipboardToolStripMenuItem.Name = "CopyImageToClipboardToolStripMenuItem"
-        Me.CopyImageToClipboardToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.V), System.Windows.Forms.Keys)
+        Me.CopyImageToClipboardToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
         Me.CopyImageToClipboardToolStripMenuItem.Size = New System.Drawing.Size(248, 22)
         Me.CopyImageToClipboardToolStripMenuItem.Text = "Copy Image to Clipboard"
         '
@@ -275,7 +275,7 @@ Partial Class Form1
         'ToolStripMenuItem3
         '
         Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
-        Me.ToolStripMenuItem3.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.V), System.Windows.Forms.Keys)
+        Me.ToolStripMenuItem3.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
         Me.ToolStripMenuItem3.Size = New System.Drawing.Size(248, 22)
         Me.ToolStripMenuItem3.Text = "Copy Image to Clipboard"
         '

@@ -128,6 +128,7 @@ Public Class Form1
             ' Copying from bounds.X, bounds.Y to 0,0 puts the screen's top-left corner at the
             ' bitmap origin.
             graphic.CopyFromScreen(bounds.X, bounds.Y, 0, 0, bounds.Size, CopyPixelOperation.SourceCopy)
+            graphic.Dispose()
             PictureBox1.Image = bmp
             ' Both picture boxes hold the same Bitmap instance. Clearing PictureBox1 (Close Image)
             ' leaves Form6.Picture still showing it.
@@ -276,6 +277,7 @@ Public Class Form1
         bmpProgram = New Bitmap(f.Width + 15, f.Height + 25, System.Drawing.Imaging.PixelFormat.Format32bppArgb)
         gProgram = Graphics.FromImage(bmpProgram)
         gProgram.CopyFromScreen(New Point(f.Location.X, f.Location.Y), New Point(0, 0), bmpProgram.Size)
+        gProgram.Dispose()
         f.FormBorderStyle = FormBorderStyle.Sizable
         Return bmpProgram
     End Function

@@ -248,7 +248,7 @@ Public Class Form4
             ' the call.
             appBD.cbSize = Marshal.SizeOf(appBD)
             ' The result is a bit mask: 3 (auto-hide plus always-on-top) falls into Case Else, and
-            ' in that case and in Case ABS_AUTOHIDE TBAppBarAlwaysOnTop keeps its previous value.
+            ' in Case ABS_AUTOHIDE TBAppBarAlwaysOnTop keeps its previous value.
             Select Case CInt(GetAppBarMessage(ABM_GETSTATE, appBD))
                 Case 0
                     TBAppBAutoHide = False
@@ -260,6 +260,7 @@ Public Class Form4
                     TBAppBAutoHide = True
                 Case Else
                     TBAppBAutoHide = True
+                    TBAppBarAlwaysOnTop = True
             End Select
         End Sub
         ' Effects: Sets the state for the Taskbar. This allows the TaskBar 

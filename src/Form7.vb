@@ -7,8 +7,7 @@ Public Class Form7
         TopMost = True
         MinimizeBox = False
         MaximizeBox = False
-        ' Values above 1 are outside the 0 to 1 range that Opacity takes.
-        Opacity = 75
+        Opacity = 0.75
         Text = "Snapshot View"
         ShowInTaskbar = False
     End Sub
