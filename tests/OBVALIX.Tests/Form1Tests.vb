@@ -19,9 +19,12 @@ Public Class Form1Tests
         Main.CaptureSelectedRegionToolStripMenuItem.PerformClick()
     End Sub
 
-    ''' <summary>Answers the save dialog with this file name.</summary>
-    Private Shared Sub SaveAs(ByVal path As String)
-        UI.Answer("Save", Sub(dialog) UI.Controls(dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path)
+    ''' <summary>Answers the save dialog with this file name; then, if given, runs before its Save is clicked.</summary>
+    Private Shared Sub SaveAs(ByVal path As String, Optional ByVal [then] As Action = Nothing)
+        UI.Answer("Save", Sub(dialog)
+                              UI.Controls(dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                              [then]?.Invoke()
+                          End Sub)
     End Sub
 
     <Fact>
@@ -140,10 +143,7 @@ Public Class Form1Tests
                    Dim path = IO.Path.GetTempFileName()
                    File.Delete(path)
                    Dim shown As List(Of String) = Nothing
-                   UI.Answer("Save", Sub(dialog)
-                                         UI.Controls(dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
-                                         shown = UI.Answer("OK")
-                                     End Sub)
+                   SaveAs(path, Sub() shown = UI.Answer("OK"))
                    Main.SaveFileAsPNGToolStripMenuItem.PerformClick()
                    Assert.False(File.Exists(path))
                    Assert.NotEmpty(shown)
