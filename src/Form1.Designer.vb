@@ -36,11 +36,11 @@ Partial Class Form1
         Me.SaveFileAsJPEGToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveFileAsPNGToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SaveFileAsTIFFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveFileAsGIFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HideToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EditToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ExtrasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.CopyImageToClipboardToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CaptureSelectedRegionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -121,7 +121,7 @@ Partial Class Form1
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SaveFileAsJPEGToolStripMenuItem, Me.SaveFileToolStripMenuItem, Me.SaveFileAsPNGToolStripMenuItem, Me.SaveFileAsTIFFToolStripMenuItem, Me.ToolStripSeparator1, Me.ExitToolStripMenuItem, Me.HideToolStripMenuItem})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SaveFileAsJPEGToolStripMenuItem, Me.SaveFileToolStripMenuItem, Me.SaveFileAsPNGToolStripMenuItem, Me.SaveFileAsGIFToolStripMenuItem, Me.ToolStripSeparator1, Me.ExitToolStripMenuItem, Me.HideToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
         Me.FileToolStripMenuItem.Text = "File"
@@ -147,12 +147,12 @@ Partial Class Form1
         Me.SaveFileAsPNGToolStripMenuItem.Size = New System.Drawing.Size(201, 22)
         Me.SaveFileAsPNGToolStripMenuItem.Text = "Save File as PNG"
         '
-        'SaveFileAsTIFFToolStripMenuItem
+        'SaveFileAsGIFToolStripMenuItem
         '
-        Me.SaveFileAsTIFFToolStripMenuItem.Name = "SaveFileAsTIFFToolStripMenuItem"
-        Me.SaveFileAsTIFFToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D4), System.Windows.Forms.Keys)
-        Me.SaveFileAsTIFFToolStripMenuItem.Size = New System.Drawing.Size(201, 22)
-        Me.SaveFileAsTIFFToolStripMenuItem.Text = "Save File as GIF"
+        Me.SaveFileAsGIFToolStripMenuItem.Name = "SaveFileAsGIFToolStripMenuItem"
+        Me.SaveFileAsGIFToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D4), System.Windows.Forms.Keys)
+        Me.SaveFileAsGIFToolStripMenuItem.Size = New System.Drawing.Size(201, 22)
+        Me.SaveFileAsGIFToolStripMenuItem.Text = "Save File as GIF"
         '
         'ToolStripSeparator1
         '
@@ -172,12 +172,12 @@ Partial Class Form1
         Me.HideToolStripMenuItem.Size = New System.Drawing.Size(201, 22)
         Me.HideToolStripMenuItem.Text = "Hide"
         '
-        'EditToolStripMenuItem
+        'ExtrasToolStripMenuItem
         '
-        Me.EditToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.CopyImageToClipboardToolStripMenuItem, Me.CaptureSelectedRegionToolStripMenuItem, Me.ToolStripSeparator3, Me.ViewToolStripMenuItem, Me.ToolStripSeparator2, Me.SettingsToolStripMenuItem})
-        Me.EditToolStripMenuItem.Name = "EditToolStripMenuItem"
-        Me.EditToolStripMenuItem.Size = New System.Drawing.Size(49, 20)
-        Me.EditToolStripMenuItem.Text = "Extras"
+        Me.ExtrasToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.CopyImageToClipboardToolStripMenuItem, Me.CaptureSelectedRegionToolStripMenuItem, Me.ToolStripSeparator3, Me.ViewToolStripMenuItem, Me.ToolStripSeparator2, Me.SettingsToolStripMenuItem})
+        Me.ExtrasToolStripMenuItem.Name = "ExtrasToolStripMenuItem"
+        Me.ExtrasToolStripMenuItem.Size = New System.Drawing.Size(49, 20)
+        Me.ExtrasToolStripMenuItem.Text = "Extras"
         '
         'ToolStripMenuItem1
         '
@@ -236,7 +236,7 @@ Partial Class Form1
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.MenuStrip1.Dock = System.Windows.Forms.DockStyle.None
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.EditToolStripMenuItem, Me.AboutToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.ExtrasToolStripMenuItem, Me.AboutToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 28)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(200, 24)
@@ -359,11 +359,11 @@ Partial Class Form1
     Friend WithEvents SaveFileAsJPEGToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveFileAsPNGToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SaveFileAsTIFFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveFileAsGIFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HideToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtrasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

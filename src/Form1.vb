@@ -49,7 +49,7 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub SaveFileAsTIFFToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveFileAsTIFFToolStripMenuItem.Click
+    Private Sub SaveFileAsGIFToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveFileAsGIFToolStripMenuItem.Click
         Dim sg As New SaveFileDialog()
         Try
             sg.Title = "Save File"
@@ -172,7 +172,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub EditToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EditToolStripMenuItem.Click
+    Private Sub ExtrasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExtrasToolStripMenuItem.Click
 
     End Sub
 

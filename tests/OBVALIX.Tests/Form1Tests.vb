@@ -111,7 +111,7 @@ Public Class Form1Tests
                    Dim saves = {(Main.SaveFileAsJPEGToolStripMenuItem, New Byte() {&HFF, &HD8}),
                                 (Main.SaveFileToolStripMenuItem, New Byte() {AscW("B"c), AscW("M"c)}),
                                 (Main.SaveFileAsPNGToolStripMenuItem, New Byte() {&H89, AscW("P"c), AscW("N"c), AscW("G"c)}),
-                                (Main.SaveFileAsTIFFToolStripMenuItem, New Byte() {AscW("G"c), AscW("I"c), AscW("F"c)})}
+                                (Main.SaveFileAsGIFToolStripMenuItem, New Byte() {AscW("G"c), AscW("I"c), AscW("F"c)})}
                    For Each save In saves
                        Dim path = IO.Path.GetTempFileName()
                        File.Delete(path)
