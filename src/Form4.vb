@@ -52,11 +52,11 @@ Public Class Form4
         ' Broadcasts WM_SETTINGCHANGE so windows reload settings; SMTO_ABORTIFHUNG with a 2000 ms
         ' timeout keeps a hung window from blocking this call.
         SendMessageTimeout(HWND_BROADCAST, _
-            Convert.ToUInt32(WM_SETTINGCHANGE), _
+            WM_SETTINGCHANGE, _
             0, _
             0, _
-            Convert.ToUInt32(SMTO_ABORTIFHUNG), _
-            Convert.ToUInt32(2000), _
+            SMTO_ABORTIFHUNG, _
+            2000, _
             lpdwResult)
 
     End Sub
@@ -65,21 +65,16 @@ Public Class Form4
 
         If result = Windows.Forms.DialogResult.Yes Then
             Dim hClockHwnd As Long
-            Dim TXT As String = btnClock.Text
 
 
             ' The button caption is the only record of the clock state, so each Case string must
             ' match the designer Text and the Text assigned below exactly; any other caption makes
             ' the click do nothing.
-            Select Case TXT
+            Select Case btnClock.Text
                 Case "Hide Clock"
                     Dim hTaskBarHwnd As Long
                     Dim hTrayHwnd As Long
-                    Dim c1 As String
-                    Dim cname As String
-                    cname = "Shell_TrayWnd"
-                    c1 = vbNullString
-                    hTaskBarHwnd = FindWindow(cname, c1)
+                    hTaskBarHwnd = FindWindow("Shell_TrayWnd", vbNullString)
                     ' Each FindWindowEx searches only the children of the handle found in the step
                     ' before, so the lookups must run in this order: taskbar, notification area,
                     ' clock.
@@ -91,11 +86,7 @@ Public Class Form4
                 Case "Show Clock"
                     Dim hTaskBarHwnd As Long
                     Dim hTrayHwnd As Long
-                    Dim c1 As String
-                    Dim cname As String
-                    cname = "Shell_TrayWnd"
-                    c1 = vbNullString
-                    hTaskBarHwnd = FindWindow(cname, c1)
+                    hTaskBarHwnd = FindWindow("Shell_TrayWnd", vbNullString)
                     hTrayHwnd = FindWindowEx(hTaskBarHwnd, 0, "TrayNotifyWnd", vbNullString)
                     hClockHwnd = FindWindowEx(hTrayHwnd, 0, "TrayClockWClass", vbNullString)
                     ShowWindow(hClockHwnd, 1)  ' show clock
@@ -111,31 +102,22 @@ Public Class Form4
         Dim result As DialogResult = MessageBox.Show("Are you sure you want to apply this setting to Windows?, This setting can be disabled when not needed by clicking the button again.", "Message", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
 
         If result = Windows.Forms.DialogResult.Yes Then
-            Dim TXT As String = btnContents.Text
 
 
             ' As with the clock, the caption holds the state and must match these Case strings
             ' exactly.
-            Select Case TXT
+            Select Case btnContents.Text
                 Case "Show TaskBar Contents"
                     Dim hTaskBarHwnd As Long
                     Dim hWindow As Long
-                    Dim c1 As String
-                    Dim cname As String
-                    cname = "Shell_TrayWnd"
-                    c1 = vbNullString
-                    hTaskBarHwnd = FindWindow(cname, c1)
+                    hTaskBarHwnd = FindWindow("Shell_TrayWnd", vbNullString)
                     hWindow = FindWindowEx(hTaskBarHwnd, 0, "ReBarWindow32", vbNullString)
                     ShowWindow(hWindow, 1)  ' show 
                     btnContents.Text = "Hide TaskBar Contents"
                 Case "Hide TaskBar Contents"
                     Dim hTaskBarHwnd As Long
                     Dim hWindow As Long
-                    Dim c1 As String
-                    Dim cname As String
-                    cname = "Shell_TrayWnd"
-                    c1 = vbNullString
-                    hTaskBarHwnd = FindWindow(cname, c1)
+                    hTaskBarHwnd = FindWindow("Shell_TrayWnd", vbNullString)
                     hWindow = FindWindowEx(hTaskBarHwnd, 0, "ReBarWindow32", vbNullString)
                     ShowWindow(hWindow, 0)  ' hide win
                     btnContents.Text = "Show TaskBar Contents"
@@ -149,10 +131,9 @@ Public Class Form4
         Dim result As DialogResult = MessageBox.Show("Are you sure you want to apply this setting to Windows?, This setting can be disabled when not needed by clicking the button again.", "Message", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
 
         If result = Windows.Forms.DialogResult.Yes Then
-            Dim TXT As String = btnAutoHide.Text
 
             ' The caption holds the state and must match these Case strings exactly.
-            Select Case TXT
+            Select Case btnAutoHide.Text
                 Case "Auto Hide TaskBar"
                     btnAutoHide.Text = "Auto Hide TaskBar Off"
                     ' Assigning AutoHide applies the change to the taskbar at once through
@@ -232,7 +213,7 @@ Public Class Form4
             Public lParam As Integer ' message specific.
         End Structure
         ' Private vars to hold HIDE and ONTOP values.
-        Private TBAppBAutoHide As Boolean
+        Private TBAppBarAutoHide As Boolean
         Private TBAppBarAlwaysOnTop As Boolean
         ' Set vars at startup.
         Public Sub New()
@@ -249,17 +230,17 @@ Public Class Form4
             appBD.cbSize = Marshal.SizeOf(appBD)
             ' The result is a bit mask: 3 (auto-hide plus always-on-top) falls into Case Else, and
             ' in Case ABS_AUTOHIDE TBAppBarAlwaysOnTop keeps its previous value.
-            Select Case CInt(GetAppBarMessage(ABM_GETSTATE, appBD))
+            Select Case GetAppBarMessage(ABM_GETSTATE, appBD)
                 Case 0
-                    TBAppBAutoHide = False
+                    TBAppBarAutoHide = False
                     TBAppBarAlwaysOnTop = False
                 Case ABS_ALWAYSONTOP
-                    TBAppBAutoHide = False
+                    TBAppBarAutoHide = False
                     TBAppBarAlwaysOnTop = True
                 Case ABS_AUTOHIDE
-                    TBAppBAutoHide = True
+                    TBAppBarAutoHide = True
                 Case Else
-                    TBAppBAutoHide = True
+                    TBAppBarAutoHide = True
                     TBAppBarAlwaysOnTop = True
             End Select
         End Sub
@@ -278,10 +259,10 @@ Public Class Form4
         ' Property to let the Set the state of the TaskBar. Like StayOnTop property
         Public Property AutoHide() As Boolean
             Get
-                Return (TBAppBAutoHide)
+                Return (TBAppBarAutoHide)
             End Get
             Set(ByVal newValue As Boolean)
-                TBAppBAutoHide = newValue
+                TBAppBarAutoHide = newValue
                 Call SetState()
             End Set
         End Property
