@@ -267,18 +267,16 @@ Public Class Form1
     ''' afterwards, whatever border it had before.
     ''' </summary>
     Private Function getSnapshot(ByVal snapshotForm As Form) As Bitmap
-        Dim f As Form
         Dim bmpProgram As Bitmap, gProgram As Graphics
-        f = snapshotForm
         Form7.FormBorderStyle = Windows.Forms.FormBorderStyle.None
 
         ' The bitmap is 15 wider and 25 taller than the form, so a 400x300 form gives a 415x325
         ' image.
-        bmpProgram = New Bitmap(f.Width + 15, f.Height + 25, System.Drawing.Imaging.PixelFormat.Format32bppArgb)
+        bmpProgram = New Bitmap(snapshotForm.Width + 15, snapshotForm.Height + 25, System.Drawing.Imaging.PixelFormat.Format32bppArgb)
         gProgram = Graphics.FromImage(bmpProgram)
-        gProgram.CopyFromScreen(New Point(f.Location.X, f.Location.Y), New Point(0, 0), bmpProgram.Size)
+        gProgram.CopyFromScreen(snapshotForm.Location, New Point(0, 0), bmpProgram.Size)
         gProgram.Dispose()
-        f.FormBorderStyle = FormBorderStyle.Sizable
+        snapshotForm.FormBorderStyle = FormBorderStyle.Sizable
         Return bmpProgram
     End Function
 
