@@ -23,7 +23,7 @@ Public Class GrayScaleConverter
         ' ten rows give 320 bytes.
         Dim imageTotalBytes As Integer = BitmapData.Stride * imageObtainedFromInput.Height
         Dim ImageData As Byte() = New Byte(imageTotalBytes - 1) {}
-        Dim totalBytes As Integer = 0
+        Dim pixelOffset As Integer = 0
         Dim LumA = 0
         ' Using the ITU-R BT. 709 primary color model:
         ' Greyscale := (R * 0.2126 + G * 0.7152 + B * 0.0722)
@@ -36,17 +36,17 @@ Public Class GrayScaleConverter
 
                 ' Byte offset of pixel (x, i). With stride 32 and 3 bytes per pixel, pixel (3, 2)
                 ' starts at byte 73.
-                totalBytes = i * BitmapData.Stride + x * bytesPerPixel
+                pixelOffset = i * BitmapData.Stride + x * bytesPerPixel
                 ' Pixel bytes are stored blue, green, red, so +2 is red and +0 is blue. A pure red
                 ' of 255 gives 54.
-                LumA = Convert.ToInt32(valueForRed * ImageData(totalBytes + 2) + valueForGreen * ImageData(totalBytes + 1) + valueForBlue * ImageData(totalBytes + 0))
+                LumA = Convert.ToInt32(valueForRed * ImageData(pixelOffset + 2) + valueForGreen * ImageData(pixelOffset + 1) + valueForBlue * ImageData(pixelOffset + 0))
                 If LumA > 255 Then
                     LumA = 255
                 End If
                 ' Any fourth byte, such as alpha, is left unchanged.
-                ImageData(totalBytes + 2) = Convert.ToByte(LumA)
-                ImageData(totalBytes + 1) = Convert.ToByte(LumA)
-                ImageData(totalBytes + 0) = Convert.ToByte(LumA)
+                ImageData(pixelOffset + 2) = Convert.ToByte(LumA)
+                ImageData(pixelOffset + 1) = Convert.ToByte(LumA)
+                ImageData(pixelOffset + 0) = Convert.ToByte(LumA)
             Next x
         Next i
         ' The edits reach the bitmap only when copied back before UnlockBits.
